@@ -34,7 +34,7 @@ Partial Class Wait
         Me.Name = "Wait"
         Me.Opacity = 0.5R
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "mail"
         Me.TopMost = True
         Me.ResumeLayout(False)

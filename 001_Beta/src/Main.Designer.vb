@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Panel
+Partial Class Main
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -22,7 +22,9 @@ Partial Class Panel
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Button5 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Button3 = New System.Windows.Forms.Button()
@@ -58,6 +60,12 @@ Partial Class Panel
         Me.left = New System.Windows.Forms.Button()
         Me.Keyboard = New System.Windows.Forms.Panel()
         Me.Key_l = New System.Windows.Forms.Label()
+        Me.ShapeContainer2 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer()
+        Me.Border = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
+        Me.Horizondal1 = New Beta.Horizondal()
+        Me.Close1 = New Beta.close()
+        Me.Min1 = New Beta.min()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Panel1.SuspendLayout()
         Me.Panel3.SuspendLayout()
         Me.Settings_p2.SuspendLayout()
@@ -73,11 +81,23 @@ Partial Class Panel
         Me.Panel1.Controls.Add(Me.Button3)
         Me.Panel1.Controls.Add(Me.Button2)
         Me.Panel1.Controls.Add(Me.Button1)
+        Me.Panel1.Controls.Add(Me.Button5)
         Me.Panel1.Controls.Add(Me.ShapeContainer1)
-        Me.Panel1.Location = New System.Drawing.Point(12, 12)
+        Me.Panel1.Location = New System.Drawing.Point(1, 30)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(40, 45)
+        Me.Panel1.Size = New System.Drawing.Size(158, 400)
         Me.Panel1.TabIndex = 0
+        '
+        'Button5
+        '
+        Me.Button5.FlatAppearance.BorderSize = 0
+        Me.Button5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button5.Location = New System.Drawing.Point(0, 56)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(158, 42)
+        Me.Button5.TabIndex = 1
+        Me.Button5.Text = "Home"
+        Me.Button5.UseVisualStyleBackColor = True
         '
         'Button4
         '
@@ -178,9 +198,9 @@ Partial Class Panel
         Me.Panel3.Controls.Add(Me.T3)
         Me.Panel3.Controls.Add(Me.T2)
         Me.Panel3.Controls.Add(Me.T1)
-        Me.Panel3.Location = New System.Drawing.Point(58, 12)
+        Me.Panel3.Location = New System.Drawing.Point(170, 40)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(40, 45)
+        Me.Panel3.Size = New System.Drawing.Size(440, 360)
         Me.Panel3.TabIndex = 6
         '
         'T20
@@ -460,16 +480,66 @@ Partial Class Panel
         Me.Key_l.TabIndex = 0
         Me.Key_l.Text = "Change keyboard settings"
         '
-        'Panel
+        'ShapeContainer2
+        '
+        Me.ShapeContainer2.Location = New System.Drawing.Point(0, 0)
+        Me.ShapeContainer2.Margin = New System.Windows.Forms.Padding(0)
+        Me.ShapeContainer2.Name = "ShapeContainer2"
+        Me.ShapeContainer2.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.Border})
+        Me.ShapeContainer2.Size = New System.Drawing.Size(647, 509)
+        Me.ShapeContainer2.TabIndex = 9
+        Me.ShapeContainer2.TabStop = False
+        '
+        'Border
+        '
+        Me.Border.BorderColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Border.Location = New System.Drawing.Point(0, 0)
+        Me.Border.Name = "Border"
+        Me.Border.Size = New System.Drawing.Size(646, 508)
+        '
+        'Horizondal1
+        '
+        Me.Horizondal1.Location = New System.Drawing.Point(165, 440)
+        Me.Horizondal1.Name = "Horizondal1"
+        Me.Horizondal1.Size = New System.Drawing.Size(470, 22)
+        Me.Horizondal1.TabIndex = 10
+        '
+        'Close1
+        '
+        Me.Close1.Location = New System.Drawing.Point(624, 2)
+        Me.Close1.Name = "Close1"
+        Me.Close1.Size = New System.Drawing.Size(21, 26)
+        Me.Close1.TabIndex = 11
+        '
+        'Min1
+        '
+        Me.Min1.Location = New System.Drawing.Point(602, 2)
+        Me.Min1.Name = "Min1"
+        Me.Min1.Size = New System.Drawing.Size(21, 26)
+        Me.Min1.TabIndex = 12
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 1000
+        '
+        'Main
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1604, 579)
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(35, Byte), Integer), CType(CType(35, Byte), Integer), CType(CType(35, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(647, 509)
+        Me.Controls.Add(Me.Close1)
+        Me.Controls.Add(Me.Min1)
+        Me.Controls.Add(Me.Horizondal1)
         Me.Controls.Add(Me.Settings_p2)
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel1)
-        Me.Name = "Panel"
-        Me.Text = "Panel"
+        Me.Controls.Add(Me.ShapeContainer2)
+        Me.ForeColor = System.Drawing.SystemColors.Control
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "Main"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Main"
         Me.Panel1.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)
         Me.Settings_p2.ResumeLayout(False)
@@ -516,4 +586,11 @@ Partial Class Panel
     Friend WithEvents Smart_pad As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Key_l As System.Windows.Forms.Label
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents Border As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents Horizondal1 As Beta.Horizondal
+    Friend WithEvents Close1 As Beta.close
+    Friend WithEvents Min1 As Beta.min
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class
