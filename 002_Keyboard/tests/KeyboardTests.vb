@@ -40,6 +40,16 @@ Public Class KeyboardTests
     End Sub
 
     <Fact>
+    Public Sub Closing_Form1_closes_its_message_window_and_the_hidden_welcome_screen()
+        Forms.Welcome_screen.Show()
+        Forms.Welcome_screen.Hide()
+        Forms.Form1.Show()
+        PumpUntil(Function() Forms.Message_window.Visible)
+        Forms.Form1.Close()
+        Assert.Empty(Application.OpenForms)
+    End Sub
+
+    <Fact>
     Public Sub Copy_Cut_and_Paste_act_on_the_selection_and_skip_an_empty_one()
         Dim text = Forms.Form1.TextBox1
         Dim options = Forms.options_window
