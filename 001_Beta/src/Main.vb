@@ -44,7 +44,9 @@ Public Class Main
     ''' Marks the swatch that has focus, the one theme() selected, as the chosen one.
     ''' </summary>
     Public Sub changer()
-        CType(ActiveControl, Button).FlatAppearance.BorderSize = 4
-        CType(ActiveControl, Button).FlatAppearance.BorderColor = Color.White
+        With CType(ActiveControl, Button).FlatAppearance
+            .BorderSize = 4
+            .BorderColor = Color.White
+        End With
     End Sub
 End Class
