@@ -20,6 +20,28 @@ Public Class KeyboardTests
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
+    ''' <summary>
+    ''' Presses the button captioned caption on the next modal dialog to open.
+    ''' </summary>
+    Private Shared Sub Answer(caption As String)
+        Dim timer As New Timer With {.Interval = 20}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(form) form.Modal)
+                                   If dialog Is Nothing Then Return
+                                   timer.Dispose()
+                                   ButtonOf(dialog, caption).PerformClick()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Private Shared Function ButtonOf(parent As Control, caption As String) As Button
+        For Each child As Control In parent.Controls
+            Dim found = If(TypeOf child Is Button AndAlso child.Text = caption, DirectCast(child, Button), ButtonOf(child, caption))
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
     Private Shared Sub PumpUntil(done As Func(Of Boolean))
         Dim watch = Stopwatch.StartNew()
         While Not done() AndAlso watch.ElapsedMilliseconds < 10000
@@ -101,5 +123,28 @@ Public Class KeyboardTests
         Cursor.Position = Cursor.Position + New Size(40, 40)
         Raise(options, "OnMouseMove", press)
         Assert.Equal(start + New Size(25, -15), options.Location)
+    End Sub
+
+    <Fact>
+    Public Sub Text_colour_and_Text_size_apply_on_OK_and_leave_the_text_on_Cancel()
+        Dim text = Forms.Form1.TextBox1
+        Dim options = Forms.options_window
+        options.Show()
+        Dim font = text.Font
+        options.ColorDialog1.Color = Color.Red
+        options.FontDialog1.Font = New Font(font.FontFamily, 20)
+        Answer("Cancel")
+        options.Button2.PerformClick()
+        Answer("Cancel")
+        options.Button7.PerformClick()
+        Assert.NotEqual(Color.Red, text.ForeColor)
+        Assert.Same(font, text.Font)
+
+        Answer("OK")
+        options.Button2.PerformClick()
+        Answer("OK")
+        options.Button7.PerformClick()
+        Assert.Equal(Color.Red.ToArgb(), text.ForeColor.ToArgb())
+        Assert.Equal(20, text.Font.Size)
     End Sub
 End Class
