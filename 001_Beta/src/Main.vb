@@ -4,7 +4,7 @@ Public Class Main
         Button1.BackColor = Button4.BackColor
     End Sub
 
-    Private Sub Translator_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Smart_pad.Paint
+    Private Sub Smart_pad_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Smart_pad.Paint
 
     End Sub
 
