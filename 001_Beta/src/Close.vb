@@ -9,8 +9,7 @@ Public Class close
     End Sub
 
     Private Sub close_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseHover
-        Dim focusedColor As Color = Main.Border.BorderColor
-        border.BorderColor = focusedColor
+        border.BorderColor = Main.Border.BorderColor
         Me.BackColor = Color.Gray
     End Sub
 
@@ -40,8 +39,7 @@ Public Class close
     ''' the control's hover and leave handling.
     ''' </summary>
     Private Sub Label1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label1.MouseHover
-        Dim focusedColor As Color = Main.Border.BorderColor
-        border.BorderColor = focusedColor
+        border.BorderColor = Main.Border.BorderColor
         Me.BackColor = Color.Gray
     End Sub
 
