@@ -7,7 +7,6 @@ using System.Drawing;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 
 namespace Smartpad
 {
@@ -50,7 +49,7 @@ namespace Smartpad
             // 
             Label1.AutoSize = true;
             Label1.BackColor = System.Drawing.Color.Transparent;
-            Label1.Font = new System.Drawing.Font("Microsoft Sans Serif", 15.75f, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+            Label1.Font = new System.Drawing.Font("Microsoft Sans Serif", 15.75f, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0);
             Label1.Location = new System.Drawing.Point(55, 34);
             Label1.Name = "Label1";
             Label1.Size = new System.Drawing.Size(165, 25);
@@ -60,7 +59,7 @@ namespace Smartpad
             // Label2
             // 
             Label2.AutoSize = true;
-            Label2.Font = new System.Drawing.Font("Microsoft Sans Serif", 9.75f, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, Conversions.ToByte(0));
+            Label2.Font = new System.Drawing.Font("Microsoft Sans Serif", 9.75f, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0);
             Label2.Location = new System.Drawing.Point(51, 146);
             Label2.Name = "Label2";
             Label2.Size = new System.Drawing.Size(169, 96);
