@@ -1,6 +1,5 @@
 using Smartpad.My;
 using System;
-using System.Collections.Generic;
 using System.ComponentModel;
 using System.Diagnostics;
 using System.Drawing;
@@ -194,42 +193,9 @@ namespace Smartpad
             // Load is attached before InitializeComponent. Load fires only when the form is first
             // shown, so the order here does not change when main_Load runs.
             Load += main_Load;
-            __ENCAddToList(this);
             InitializeComponent();
         }
 
-        [DebuggerNonUserCode()]
-        private static void __ENCAddToList(object value)
-        {
-            List<WeakReference> obj = __ENCList;
-            lock (obj)
-            {
-                // Compacting happens only when the list is full. Dead weak references are shifted
-                // out, and Capacity is set to the live count, so the Add below grows the list
-                // again rather than letting it fill with dead entries.
-                if (__ENCList.Count == __ENCList.Capacity)
-                {
-                    int last = 0;
-                    int num = checked(__ENCList.Count - 1);
-                    for (int i = 0; i <= num; i++)
-                    {
-                        WeakReference item = __ENCList[i];
-                        if (item.IsAlive)
-                        {
-                            if (i != last)
-                            {
-                                __ENCList[last] = __ENCList[i];
-                            }
-                            last = checked(last + 1);
-                        }
-                    }
-                    // Everything from index last onward is either dead or already copied forward.
-                    __ENCList.RemoveRange(last, checked(__ENCList.Count - last));
-                    __ENCList.Capacity = __ENCList.Count;
-                }
-                __ENCList.Add(new WeakReference(RuntimeHelpers.GetObjectValue(value)));
-            }
-        }
         [AccessedThroughProperty("Label1")]
         private Label _Label1;
 
@@ -243,7 +209,6 @@ namespace Smartpad
         [AccessedThroughProperty("Button1")]
         private Button _Button1;
         private int i;
-        private static List<WeakReference> __ENCList = new List<WeakReference>();
         private void Timer1_Tick(object sender, EventArgs e)
         {
             // Counts ticks at the 10 ms interval; the window switch happens on tick 100, about one
