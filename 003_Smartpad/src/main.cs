@@ -214,7 +214,7 @@ namespace Smartpad
             // Counts ticks at the 10 ms interval; the window switch happens on tick 100, about one
             // second after Start. i is never reset, so a second Start after tick 100 would not
             // switch again.
-            i = checked(i + 1);
+            i++;
             // The check is for equality, so only tick 100 triggers the switch; Stop runs there
             // too, so later ticks do not occur.
             if (i == 100)
