@@ -1,8 +1,6 @@
 using System.CodeDom.Compiler;
 using System.ComponentModel;
 using System.Configuration;
-using System.Runtime.CompilerServices;
-using Microsoft.VisualBasic.ApplicationServices;
 
 namespace Smartpad.My {
     [System.ComponentModel.EditorBrowsable(global::System.ComponentModel.EditorBrowsableState.Advanced)]
@@ -24,9 +22,7 @@ namespace Smartpad.My {
         public static MySettings Default {
             get {
                 if (!addedHandler) {
-                    object objectValue = addedHandlerLockObject;
-                    Microsoft.VisualBasic.CompilerServices.ObjectFlowControl.CheckForSyncLockOnValueType(objectValue);
-                    lock (objectValue) {
+                    lock (addedHandlerLockObject) {
                         if (!addedHandler) {
                             MyProject.Application.Shutdown += AutoSaveSettings;
                             addedHandler = true;
@@ -40,6 +36,6 @@ namespace Smartpad.My {
         private static bool addedHandler;
         
         private static MySettings defaultInstance = ((MySettings)(global::System.Configuration.ApplicationSettingsBase.Synchronized(new MySettings())));
-        private static object addedHandlerLockObject = RuntimeHelpers.GetObjectValue(new object());
+        private static object addedHandlerLockObject = new object();
     }
 }
